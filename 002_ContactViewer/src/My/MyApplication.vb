@@ -1,0 +1,41 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+
+        Private Sub MyApplication_StartupNextInstance(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
+            ' Each argument overwrites tFile, so only the last is used; with none, the previous
+            ' path is reloaded.
+            For Each z As String In e.CommandLine
+                My.Forms.fMain.tFile.Text = z
+            Next
+            Try
+                Dim fname As String
+                fname = My.Computer.FileSystem.GetFileInfo(My.Forms.fMain.tFile.Text).Name
+                ' Tests litem's current text, not the file; once set to "Picture", later launches
+                ' take the text branch.
+                If My.Forms.fMain.litem.Text.ToLower = "pic" Then
+                    My.Forms.fMain.litem.Text = "Picture"
+                    My.Forms.fMain.tValue.Visible = False
+                    My.Forms.fMain.pbox.Visible = True
+                    My.Forms.fMain.picB.Visible = True
+                    My.Forms.fMain.pbox.BackgroundImage = My.Resources.Loading
+                    My.Forms.fMain.picB.BringToFront()
+                    My.Forms.fMain.picB.ImageLocation = My.Forms.fMain.tFile.Text
+                Else
+                    ' A failed read lands in the empty Catch, leaving earlier content and title.
+                    My.Forms.fMain.tValue.Text = My.Computer.FileSystem.ReadAllText(My.Forms.fMain.tFile.Text)
+                    My.Forms.fMain.tValue.Visible = True
+                    My.Forms.fMain.pbox.Visible = False
+                    My.Forms.fMain.picB.Visible = False
+                End If
+                My.Forms.fMain.Text = My.Forms.fMain.litem.Text & " : Contact Viewer"
+                My.Forms.fMain.Focus()
+            Catch ex As Exception
+
+            End Try
+        End Sub
+    End Class
+
+
+End Namespace
