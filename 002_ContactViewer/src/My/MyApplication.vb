@@ -12,8 +12,8 @@ Namespace My
             Try
                 Dim fname As String
                 fname = My.Computer.FileSystem.GetFileInfo(My.Forms.fMain.tFile.Text).Name
-                ' Tests litem's current text, not the file; once set to "Picture", later launches
-                ' take the text branch.
+                ' As at load, the new file's name without its four-character extension.
+                My.Forms.fMain.litem.Text = fname.Remove(fname.Length - 4, 4)
                 If My.Forms.fMain.litem.Text.ToLower = "pic" Then
                     My.Forms.fMain.litem.Text = "Picture"
                     My.Forms.fMain.tValue.Visible = False
