@@ -3,7 +3,8 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build Tests/Tests.vbproj -v q -nologo
-export MONO_IOMAP=all
+# MONO_PATH: a program that another starts through a backslash path (Shell) finds its libraries.
+export MONO_IOMAP=all MONO_PATH="$PWD/install"
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 run=(mono "$runner" Tests/bin/Tests.dll -noshadow "$@")
 [ -n "$DISPLAY" ] || run=(xvfb-run -a "${run[@]}")

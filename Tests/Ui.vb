@@ -25,21 +25,29 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs action; each modal dialog it opens is read (its title and every text on it) and then
-    ''' closed with the next of the answers. Returns what the dialogs said, one line each.
+    ''' Runs action; each modal dialog it opens (but the splash, which closes itself) is read (its
+    ''' title and every text on it) and then given the next answer: a DialogResult that closes it,
+    ''' or an Action(Of Form) that works it as a user would. Returns what the dialogs said.
     ''' </summary>
-    Friend Function Answer(action As Action, ParamArray answers As DialogResult()) As List(Of String)
+    Friend Function Answer(action As Action, ParamArray answers As Object()) As List(Of String)
         Dim said As New List(Of String)
         Dim seen As New HashSet(Of Form)
         Dim n As Integer = 0
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then
+                                   If f.Modal AndAlso f.Visible AndAlso f.Name <> "splash" AndAlso seen.Add(f) Then
                                        Dim message = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                        said.Add(f.Text & ": " & If(message IsNot Nothing, message.GetValue(f), String.Join(" ", AllText(f))))
-                                       f.DialogResult = If(n < answers.Length, answers(n), DialogResult.Cancel)
+                                       Dim reply = If(n < answers.Length, answers(n), DialogResult.Cancel)
                                        n += 1
+                                       ' Answered after this tick returns, so the timer goes on
+                                       ' ticking in any dialog that the answer opens.
+                                       If TypeOf reply Is Action(Of Form) Then
+                                           f.BeginInvoke(reply, f)
+                                       Else
+                                           f.BeginInvoke(New Action(Sub() f.DialogResult = CType(reply, DialogResult)))
+                                       End If
                                    End If
                                Next
                            End Sub

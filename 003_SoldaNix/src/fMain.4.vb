@@ -4,8 +4,6 @@ Imports System.Collections.ObjectModel
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
-    Dim saved As Boolean
-
     Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
         bCList_Click(sender, e)
         tFind.Focus()

@@ -80,7 +80,7 @@ Public Class fSetup
         My.Computer.FileSystem.CreateDirectory(tpath.Text & "\Contacts")
 
         val = 0
-        For Each dir In My.Computer.FileSystem.GetDirectories(My.Settings.Path & "\Contacts", FileIO.SearchOption.SearchTopLevelOnly)
+        For Each dir As String In My.Computer.FileSystem.GetDirectories(My.Settings.Path & "\Contacts", FileIO.SearchOption.SearchTopLevelOnly)
             Dim name As String = My.Computer.FileSystem.GetFileInfo(dir).Name
 
             status = "Moving contact : " & name & " ..."

@@ -1,0 +1,277 @@
+Imports System.IO
+Imports Xunit
+Imports Book = SoldaNix.My.MyProject
+Imports Settings = SoldaNix.My.MySettings
+
+''' <summary>Phonebook.exe's jobs, run in this process through its own forms and handlers.</summary>
+Public Class PhonebookTests
+
+    Private ReadOnly root As String = NewFolder()
+    Private ReadOnly contacts As String = Path.Combine(root, "Contacts")
+
+    Public Sub New()
+        Directory.CreateDirectory(contacts)
+        Directory.CreateDirectory(Path.Combine(root, "Default"))
+        Picture(Path.Combine(root, "Default", "pic.jpg"), 8, 8)
+        Settings.Default.Path = root
+        Settings.Default.First = False
+        Settings.Default.StartupNote = False
+        Settings.Default.Picture = True
+    End Sub
+
+    ''' <summary>A contact with every file that the list reads.</summary>
+    Private Function Full(name As String, Optional mobile As String = "555 0100") As String
+        Dim d = Contact(contacts, name, "Name.pbn", name, "FullName.pbi", name & " Smith", "Mobile.pbi", mobile,
+                        "Home.pbi", "555 0200", "Other.pbi", "", "Address.pbi", "1 High Street", "email.pbi", name & "@example.org",
+                        "Description.pbi", "a friend")
+        Picture(Path.Combine(d, "Pic.pbp"), 40, 30)
+        Return d
+    End Function
+
+    ''' <summary>Starts the main window as the program does, with these arguments.</summary>
+    Private Function Start(ParamArray args As String()) As SoldaNix.fMain
+        SetArgs(Book.Application, args)
+        Book.Forms.fMain = Nothing
+        Dim f = Book.Forms.fMain
+        f.currpath = Install
+        f.Show()
+        Return f
+    End Function
+
+    Private Sub [Select](f As SoldaNix.fMain, name As String, ParamArray answers As Object())
+        Answer(Sub() f.ListB.SelectedItem = name, answers)
+        WaitFor(Function() f.picBox.BackgroundImage IsNot Nothing AndAlso f.picBox.BackgroundImage.Width <> 16)
+    End Sub
+
+    Private Function Items(f As SoldaNix.fMain) As String()
+        Return f.ListB.Items.Cast(Of String).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub FirstStartCopiesTheBundledFoldersThenLaterStartsGoStraightToTheList()
+        Settings.Default.First = True
+        Dim chosen = NewFolder()
+        Dim f As SoldaNix.fMain = Nothing
+        Dim said = Answer(Sub() f = Start(), New Action(Of Form)(
+            Sub(setup)
+                ' The program's own folder here is the install tree; the user picks chosen.
+                setup.GetType().GetField("path", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(setup, Install)
+                CType(setup, SoldaNix.fInitialSetup).tpath.Text = chosen
+                CType(setup, SoldaNix.fInitialSetup).bOK.PerformClick()
+            End Sub))
+        Assert.Equal(1, said.Count)
+        Assert.Contains("Select a folder as contact folder", said(0))
+        Assert.True(File.Exists(Path.Combine(chosen, "Default", "pic.jpg")))
+        Assert.True(Directory.Exists(Path.Combine(chosen, "Contacts")))
+        Assert.Equal(chosen, Settings.Default.Path)
+        Assert.False(Settings.Default.First)
+        Assert.Equal("0 contact(s) found", f.lStatus.Text)
+        f.Close()
+
+        Contact(Path.Combine(chosen, "Contacts"), "Alpha", "Name.pbn", "Alpha")
+        said = Answer(Sub() f = Start())
+        Assert.Empty(said)
+        Assert.Equal({"Alpha"}, Items(f))
+        Assert.Equal("1 contact(s) found", f.lStatus.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AMissingContactFolderSaysSoAndRunsTheSetupAgain()
+        Directory.Delete(contacts)
+        Dim f As SoldaNix.fMain = Nothing
+        Dim said = Answer(Sub() f = Start(), DialogResult.OK, New Action(Of Form)(
+            Sub(setup)
+                Directory.CreateDirectory(contacts)
+                setup.Close()
+            End Sub))
+        Assert.Equal(2, said.Count)
+        Assert.Contains("could not find the contact folder", said(0))
+        Assert.Contains("Select a folder as contact folder", said(1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ViewAllAndClearListFromTheButtonsAndTheMenu()
+        Full("Alpha") : Full("Beta")
+        Dim f = Start()
+        Assert.Equal({"Alpha", "Beta"}, Items(f).OrderBy(Function(s) s).ToArray())
+        Raise(f, "bCList_Click")
+        Assert.Empty(Items(f))
+        Raise(f, "bVAll_Click")
+        Assert.Equal(2, Items(f).Length)
+        Raise(f, "ToolStripMenuItem2_Click")
+        Assert.Empty(Items(f))
+        Raise(f, "ToolStripMenuItem1_Click")
+        Assert.Equal("2 contact(s) found", f.lStatus.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAContactShowsEveryFieldAndItsPicture()
+        Full("Alpha")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        Assert.Equal({"Alpha", "Alpha Smith", "555 0100", "555 0200", "1 High Street", "Alpha@example.org", "a friend"},
+                     {f.lName.Text, f.lFName.Text, f.lMobile.Text, f.lHome.Text, f.lAddress.Text, f.lEmail.Text, f.lDes.Text})
+        Assert.Equal(40, f.picBox.BackgroundImage.Width)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AContactMissingAFileAsksToUpdate()
+        Full("Alpha")
+        File.Delete(Path.Combine(contacts, "Alpha", "Home.pbi"))
+        Dim f = Start()
+        Dim said = Answer(Sub() f.ListB.SelectedItem = "Alpha", DialogResult.No)
+        Assert.Equal({"Contact update: This contact information is invalid or in an earlier version." & vbCrLf & "Do you want to update?"}, said)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsExactNamesPartsOfNamesAndTextInsideContacts()
+        Full("Alpha") : Full("Alphabet") : Full("Beta", "777 alpha") : Full("Gamma")
+        Dim f = Start()
+        f.tFind.Text = "Gamma"
+        f.bGO.PerformClick()
+        Assert.Equal({"Gamma"}, Items(f))
+        f.tFind.Text = "pha"
+        f.bGO.PerformClick()
+        Assert.Equal({"Alpha", "Alphabet", "Beta"}, Items(f).OrderBy(Function(s) s).ToArray())
+        Assert.Equal("3 contact(s) found", f.lStatus.Text)
+        f.tFind.Text = "777"
+        f.bGO.PerformClick()
+        Assert.Equal({"Beta"}, Items(f))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TypingSelectsTheFirstNameThatStartsWithTheText()
+        Full("Alpha") : Full("Beta") : Full("Bravo")
+        Dim f = Start()
+        f.tFind.Text = "b"
+        Assert.Equal(Items(f).First(Function(s) s.StartsWith("B")), f.ListB.SelectedItem)
+        f.tFind.Text = "BR"
+        Assert.Equal("Bravo", f.ListB.SelectedItem)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClickingThePictureShowsItLargeWithTheName()
+        Full("Alpha")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        Dim shown As Image = Nothing, name As String = Nothing
+        Dim said = Answer(Sub() f.picBox_Click(f.picBox, EventArgs.Empty), New Action(Of Form)(
+            Sub(view)
+                shown = CType(view, SoldaNix.fView).picBox.BackgroundImage
+                name = CType(view, SoldaNix.fView).lName.Text
+                view.Close()
+            End Sub))
+        Assert.Equal(1, said.Count)
+        Assert.Equal(40, shown.Width)
+        Assert.Equal("Alpha", name)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintHidesEmptyFieldsAndPrintsToAFile()
+        Full("Alpha")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        Dim output = Path.Combine(root, "card.png")
+        Dim hidden As Boolean, shown As Boolean
+        Answer(Sub() f.bPrint.PerformClick(), New Action(Of Form)(
+            Sub(print)
+                Dim p = CType(print, SoldaNix.fPrintPre)
+                hidden = p.lOther.Visible OrElse p.lOther2.Visible
+                shown = p.lMobile.Visible
+                p.chkFile.Checked = True
+                p.tPFName.Text = output
+                p.bPrint.PerformClick()
+            End Sub))
+        Assert.False(hidden)
+        Assert.True(shown)
+        Using card = Image.FromFile(output)
+            Assert.True(card.Width > 100)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PreviewShowsTheCard()
+        Full("Alpha")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        Dim said = Answer(Sub() f.bPrint.PerformClick(), New Action(Of Form)(Sub(print) CType(print, SoldaNix.fPrintPre).bPre.PerformClick()), DialogResult.OK, DialogResult.OK, DialogResult.OK)
+        ' The preview window with its page; Mono's preview then says that no printer is installed.
+        Assert.StartsWith(": Page 1", said(1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramsDetails()
+        Dim f = Start()
+        Dim about As SoldaNix.fAbout = Nothing
+        Answer(Sub() Raise(f, "ToolStripMenuItem5_Click"), New Action(Of Form)(
+            Sub(a)
+                about = a
+                WaitFor(Function() about.lSize.Text.StartsWith(": "))
+                a.Close()
+            End Sub))
+        Assert.Equal(": Alrotro Phonebook", about.lProduct.Text)
+        Assert.Equal(": 1.0.0.0", about.lVersion.Text)
+        Assert.Equal("Copyright © Alrotro", about.lcopyright.Text)
+        Assert.StartsWith("A contact book", about.lDes.Text)
+        Assert.Matches("^: [0-9.]+ (Bytes|KB|MB|GB)$", about.lSize.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WhatsNewShowsAtStartWhenSetAndFromTheMenu()
+        Settings.Default.StartupNote = True
+        Dim f As SoldaNix.fMain = Nothing
+        Dim said = Answer(Sub()
+                              f = Start()
+                              WaitFor(Function() Not f.tmrStartup.Enabled)
+                          End Sub, DialogResult.OK)
+        Assert.Single(said)
+        Assert.StartsWith("What's new", said(0))
+        said = Answer(Sub() Raise(f, "ToolStripMenuItem8_Click"), DialogResult.OK)
+        Assert.StartsWith("What's new", said.Single())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AContactNamedOnTheCommandLineOpensInTheEditPanel()
+        Full("Alpha") : Full("Beta")
+        Dim f = Start("Beta")
+        Assert.Equal("Beta", f.tname.Text)
+        Assert.Equal("Beta Smith", f.tfname.Text)
+        Assert.Equal("Edit Beta ...", f.Labeladd.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheWindowMovesAndResizes()
+        Dim f = Start()
+        Dim left = f.Left, width = f.Width
+        Raise(f, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Raise(f, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0))
+        Assert.Equal(left + 40, f.Left)
+        Raise(f, "bResize_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(f, "bResize_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 35, 5, 0))
+        Assert.Equal(width + 30, f.Width)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWithAnUnsavedContactAsks()
+        Dim f = Start()
+        f.bAdd.PerformClick()
+        f.tname.Text = "Delta"
+        Dim said = Answer(Sub() f.bClose.PerformClick(), DialogResult.Yes)
+        Assert.Equal({"Contact not saved: The contact Delta is not saved. Do you want to continue editing save?"}, said)
+        f.Close()
+    End Sub
+End Class
