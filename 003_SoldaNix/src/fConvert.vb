@@ -93,8 +93,8 @@ Public Class fConvert
                 My.Computer.FileSystem.WriteAllText(path & "\Address.pbi", "", False)
                 Try
                     If My.Computer.FileSystem.FileExists(path & "\Add.pbi") Then
-                        My.Computer.FileSystem.WriteAllText(path & "\Address.pbi", My.Computer.FileSystem.ReadAllText(path & "\add.pbi"), False)
-                        My.Computer.FileSystem.DeleteFile(path & "\add.pbi", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
+                        My.Computer.FileSystem.WriteAllText(path & "\Address.pbi", My.Computer.FileSystem.ReadAllText(path & "\Add.pbi"), False)
+                        My.Computer.FileSystem.DeleteFile(path & "\Add.pbi", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                     End If
                 Catch ex As Exception
                 End Try
@@ -120,7 +120,7 @@ Public Class fConvert
                         My.Computer.FileSystem.CopyFile(path & "\Pic.jpg", path & "\Pic.pbp")
                         My.Computer.FileSystem.DeleteFile(path & "\Pic.jpg", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                     Else
-                        My.Computer.FileSystem.CopyFile(My.Settings.Path & "\Default\Pic.jpg", path & "\Pic.pbp")
+                        My.Computer.FileSystem.CopyFile(My.Settings.Path & "\Default\pic.jpg", path & "\Pic.pbp")
                     End If
                 Catch ex As Exception
                 End Try

@@ -17,7 +17,7 @@ Partial Public Class fMain
 
         ' Each contact is stored as a subfolder of Path\contacts, so listing cannot proceed
         ' without this folder.
-        If My.Computer.FileSystem.DirectoryExists(My.Settings.Path & "\contacts") = False Then
+        If My.Computer.FileSystem.DirectoryExists(My.Settings.Path & "\Contacts") = False Then
             MsgBox("Soldanix could not find the contact folder. It has been deleted, moved or renamed. Please select the contact folder from the next dialog.", MsgBoxStyle.Exclamation, "Contact folder")
             fInitialSetup.ShowDialog()
             ' The program ends only when the Path folder itself is still missing after setup runs

@@ -70,13 +70,13 @@ Partial Public Class fMain
             problematic = True
         End Try
         'Check if the pictures is exists
-        Dim proinfo As Boolean = My.Computer.FileSystem.FileExists(My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\pic.pbp")
+        Dim proinfo As Boolean = My.Computer.FileSystem.FileExists(My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp")
         'Insert the pictue into the picture box
         If proinfo = True Then
             ' The photo loads into picB. picBox keeps the loading image until picB_LoadCompleted
-            ' copies the result over. With no pic.pbp, the loading image stays.
+            ' copies the result over. With no Pic.pbp, the loading image stays.
             picB.BringToFront()
-            picB.ImageLocation = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\pic.pbp"
+            picB.ImageLocation = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp"
         Else
         End If
         'Crash protection
@@ -153,16 +153,15 @@ Partial Public Class fMain
                 Try
                     'Create the contact profile in the contacts folder and write contact's information in that file
                     My.Computer.FileSystem.CreateDirectory(My.Settings.Path & "\Contacts\" & tname.Text)
-                    ' These files are written as "other.pbi", "Email.pbi" and "Pic.pbp", while the
-                    ' display reads "Other.pbi", "email.pbi" and "pic.pbp". They match only
-                    ' because Windows file names ignore case.
+                    ' These names are the ones that the display, properties and converter use,
+                    ' letter for letter, so they match where file names are case-sensitive.
                     My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Name.pbn", tname.Text, False)
                     My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\FullName.pbi", tfname.Text, False)
                     My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Mobile.pbi", tmobile.Text, False)
                     My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Home.pbi", tHome.Text, False)
                     My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Address.pbi", taddress.Text, False)
-                    My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\other.pbi", tother.Text, False)
-                    My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Email.pbi", temail.Text, False)
+                    My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Other.pbi", tother.Text, False)
+                    My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\email.pbi", temail.Text, False)
                     My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Description.pbi", tdes.Text, False)
                     'Adding the picture
                     My.Computer.FileSystem.CopyFile(tPicPath.Text, My.Settings.Path & "\Contacts\" & tname.Text & "\Pic.pbp", True)
@@ -198,8 +197,8 @@ Partial Public Class fMain
                 My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Mobile.pbi", tmobile.Text, False)
                 My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Home.pbi", tHome.Text, False)
                 My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Address.pbi", taddress.Text, False)
-                My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\other.pbi", tother.Text, False)
-                My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Email.pbi", temail.Text, False)
+                My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Other.pbi", tother.Text, False)
+                My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\email.pbi", temail.Text, False)
                 My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Description.pbi", tdes.Text, False)
                 picB.ImageLocation = Nothing
                 pEditB.ImageLocation = Nothing
@@ -259,8 +258,8 @@ Partial Public Class fMain
         ' itself.
         bReset_Click(sender, e)
         bclear.Enabled = False
-        pEditB.ImageLocation = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\pic.pbp"
-        tPicPath.Text = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\pic.pbp"
+        pEditB.ImageLocation = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp"
+        tPicPath.Text = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp"
         padd.BringToFront()
         AcceptButton = bSave
         tname.Focus()

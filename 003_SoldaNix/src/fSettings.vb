@@ -111,13 +111,13 @@ Public Class fSettings
 
     Private Sub Bde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bde.Click
         'Change a text in box
-        tdefault.Text = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath) & "\Default\Pic.jpg"
+        tdefault.Text = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath) & "\Default\pic.jpg"
         'Load the contact picture
         pEditB.BringToFront()
         'Load a background temporary
         pEditBox.BackgroundImage = My.Resources.Loading
         ' This points to the copy next to the executable, not the one in the contact folder.
-        pEditB.ImageLocation = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath) & "\Default\Pic.jpg"
+        pEditB.ImageLocation = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath) & "\Default\pic.jpg"
         ' These values are only kept if OK is pressed.
         sys.Enabled = True
         'Other settings
