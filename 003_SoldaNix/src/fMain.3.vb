@@ -253,10 +253,11 @@ Partial Public Class fMain
         taddress.Text = lAddress.Text
         temail.Text = lEmail.Text
         tdes.Text = lDes.Text
-        ' bReset sets up the picture panel. The lines below then replace its default path with the
-        ' contact's own picture, and bclear is disabled so an unchanged picture is not copied over
-        ' itself.
-        bReset_Click(sender, e)
+        ' The picture panel is set up as bReset does, but straight with the contact's own picture:
+        ' under Mono a PictureBox cannot start a second load while the default one still runs.
+        ' bclear is disabled so an unchanged picture is not copied over itself.
+        pEditB.BringToFront()
+        pEditBox.BackgroundImage = My.Resources.Loading
         bclear.Enabled = False
         pEditB.ImageLocation = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp"
         tPicPath.Text = My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp"
