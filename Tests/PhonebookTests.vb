@@ -274,4 +274,195 @@ Public Class PhonebookTests
         Assert.Equal({"Contact not saved: The contact Delta is not saved. Do you want to continue editing save?"}, said)
         f.Close()
     End Sub
+
+    Private Function Folder(name As String) As String
+        Return Path.Combine(contacts, name)
+    End Function
+
+    <Fact>
+    Public Sub AddingAContactWritesItsFilesAndPictureAndItThenShows()
+        Dim f = Start()
+        Raise(f, "ToolStripMenuItem6_Click")
+        f.tname.Text = "Delta" : f.tfname.Text = "Delta Jones" : f.tmobile.Text = "1" : f.tHome.Text = "2"
+        f.tother.Text = "3" : f.taddress.Text = "4 Low Road" : f.temail.Text = "d@example.org" : f.tdes.Text = "new"
+        Assert.Empty(Answer(Sub() f.bSave.PerformClick()))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(root, "Default", "pic.jpg")), File.ReadAllBytes(Path.Combine(Folder("Delta"), "Pic.pbp")))
+        Assert.Empty(Answer(Sub() [Select](f, "Delta")))
+        Assert.Equal({"Delta", "Delta Jones", "1", "2", "3", "4 Low Road", "d@example.org", "new"},
+                     {f.lName.Text, f.lFName.Text, f.lMobile.Text, f.lHome.Text, f.lOther.Text, f.lAddress.Text, f.lEmail.Text, f.lDes.Text})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddingRefusesAnEmptyOrExistingNameAndLeavingAnExistingNameAppendsTwo()
+        Full("Alpha")
+        Dim f = Start()
+        f.bAdd.PerformClick()
+        Dim refused = "Adding contact: Please check the details you entered are correct"
+        Assert.Equal({refused}, Answer(Sub() f.bSave.PerformClick(), DialogResult.OK))
+        f.tname.Text = "Alpha"
+        f.tfname.Text = "Other Alpha"
+        Assert.Equal(refused, Answer(Sub() f.bSave.PerformClick(), DialogResult.OK, DialogResult.OK)(0))
+        Assert.Equal("Alpha Smith", File.ReadAllText(Path.Combine(Folder("Alpha"), "FullName.pbi")))
+        f.bAdd.PerformClick()
+        f.tname.Text = "Alpha"
+        Assert.Equal({"Calling name error: Alpha is already exists. Please enter a different name"}, Answer(Sub() f.tfname.Focus(), DialogResult.OK))
+        Assert.Equal("Alpha - 2", f.tname.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditingSavesTheFieldsRenamesTheFolderAndCopiesThePictureOnlyWhenChangedOrReset()
+        Full("Alpha")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        f.bEdit.PerformClick()
+        f.tname.Text = "Alfa" : f.tmobile.Text = "999"
+        f.bSave.PerformClick()
+        Assert.False(Directory.Exists(Folder("Alpha")))
+        Assert.Equal("999", File.ReadAllText(Path.Combine(Folder("Alfa"), "Mobile.pbi")))
+        Assert.Equal("Alfa", File.ReadAllText(Path.Combine(Folder("Alfa"), "Name.pbn")))
+        Assert.Equal("Alfa", f.lName.Text)
+        Dim own = File.ReadAllBytes(Path.Combine(Folder("Alfa"), "Pic.pbp"))
+        Assert.NotEqual(File.ReadAllBytes(Path.Combine(root, "Default", "pic.jpg")), own)
+
+        Pause()
+        f.bEdit.PerformClick()
+        f.tmobile.Text = "cancelled"
+        f.bCancel.PerformClick()
+        Assert.Equal("999", File.ReadAllText(Path.Combine(Folder("Alfa"), "Mobile.pbi")))
+
+        f.bEdit.PerformClick()
+        Pause()
+        f.bReset.PerformClick()
+        f.bSave.PerformClick()
+        Assert.Equal(File.ReadAllBytes(Path.Combine(root, "Default", "pic.jpg")), File.ReadAllBytes(Path.Combine(Folder("Alfa"), "Pic.pbp")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ThePictureIsChangedThroughTheFileDialog()
+        Full("Alpha")
+        Dim chosen = Path.Combine(root, "new.png")
+        Picture(chosen, 12, 34)
+        Dim f = Start()
+        [Select](f, "Alpha")
+        f.bEdit.PerformClick()
+        Pause()
+        Answer(Sub() f.bChange.PerformClick(), ChooseFile(chosen))
+        Assert.Equal(chosen, f.tPicPath.Text)
+        f.bSave.PerformClick()
+        Assert.Equal(File.ReadAllBytes(chosen), File.ReadAllBytes(Path.Combine(Folder("Alpha"), "Pic.pbp")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAsksFirst()
+        Full("Alpha") : Full("Beta")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        Assert.Equal({"Confirm delete : SoldaNix: Are you sure you want to delete the contact Alpha ?"}, Answer(Sub() f.bDelete.PerformClick(), DialogResult.No))
+        Assert.True(Directory.Exists(Folder("Alpha")))
+        Answer(Sub() Raise(f, "MenuDel_Click"), DialogResult.Yes)
+        Assert.False(Directory.Exists(Folder("Alpha")))
+        Assert.Equal({"Beta"}, Items(f))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PropertiesShowTheContactsDetailsSizesAndHiddenFlag()
+        Full("Alpha")
+        File.WriteAllBytes(Path.Combine(Folder("Alpha"), "Pic.pbp"), New Byte(3000 - 1) {})
+        Full("Beta")
+        File.WriteAllBytes(Path.Combine(Folder("Beta"), "Pic.pbp"), New Byte(1572864 - 1) {})
+        Dim f = Start()
+        Dim shown As New List(Of String)
+        Dim read = Work(Of SoldaNix.fProp)(Sub(p)
+                                               shown.AddRange({p.lfname.Text, p.llocation.Text, p.lFsize.Text, p.lpsize.Text, p.lcreated.Text, p.chkHid.Checked.ToString()})
+                                               p.chkHid.Checked = True
+                                               p.bOK.PerformClick()
+                                           End Sub)
+        f.ListB.SelectedItem = "Alpha"
+        Answer(Sub() Raise(f, "MenuProp_Click"), read)
+        Assert.Equal({"Alpha Smith", root & "\Contacts\Alpha", "2.998 KB", "2.929 KB"}, shown.Take(4))
+        Assert.Equal(Directory.GetCreationTime(Folder("Alpha")).ToString(), shown(4))
+        shown.Clear()
+        f.ListB.SelectedItem = "Beta"
+        Answer(Sub() Raise(f, "ListB_DoubleClick"), read)
+        Assert.Equal({"1.500 MB", "1.5 MB"}, shown.Skip(2).Take(2))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SettingsChangeTheDefaultPictureAndSaveTheChecks()
+        Full("Alpha")
+        Dim chosen = Path.Combine(root, "default.png")
+        Picture(chosen, 20, 20)
+        Dim f = Start()
+        Answer(Sub() f.bSettings.PerformClick(),
+               Work(Of SoldaNix.fSettings)(Sub(s)
+                                               Assert.Equal(root & "\Default\pic.jpg", s.tdefault.Text)
+                                               s.chktop.Checked = True : s.chkPicture.Checked = False : s.chkWhat.Checked = True
+                                               Raise(s, "pEditBox_Click")
+                                               s.bOK.PerformClick()
+                                           End Sub),
+               ChooseFile(chosen))
+        Assert.Equal(File.ReadAllBytes(chosen), File.ReadAllBytes(Path.Combine(root, "Default", "pic.jpg")))
+        Assert.True(Settings.Default.TopMost)
+        Assert.False(Settings.Default.Picture)
+        Assert.True(Settings.Default.StartupNote)
+        Assert.False(f.picBox.Visible)
+
+        Answer(Sub() Raise(f, "ToolStripMenuItem4_Click"),
+               Work(Of SoldaNix.fSettings)(Sub(s)
+                                               s.Bde.PerformClick()
+                                               Assert.Equal(Path.GetDirectoryName(Application.ExecutablePath) & "\Default\pic.jpg", s.tdefault.Text)
+                                               Assert.True(s.chkPicture.Checked And Not s.chktop.Checked)
+                                               s.bCancel.PerformClick()
+                                           End Sub))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheFolderMovesEveryContactAndTheDefaultPicture()
+        Full("Alpha") : Full("Beta")
+        Dim target = NewFolder()
+        Dim f = Start()
+        Dim moving As Boolean
+        Answer(Sub() f.bSettings.PerformClick(),
+               Work(Of SoldaNix.fSettings)(Sub(s)
+                                               s.bFChange.PerformClick()
+                                               Assert.Equal(target, s.tpath.Text)
+                                               s.Close()
+                                           End Sub),
+               Work(Of SoldaNix.fSetup)(Sub(s)
+                                            s.bFChange.PerformClick()
+                                            s.bOK.PerformClick()
+                                            moving = s.GRMove.Visible
+                                        End Sub),
+               ChooseFolder(Function() CType(Application.OpenForms("fSetup"), SoldaNix.fSetup).FolderD, target))
+        Assert.True(moving)
+        Assert.Equal(target, Settings.Default.Path)
+        Assert.True(File.Exists(Path.Combine(target, "Contacts", "Alpha", "Name.pbn")))
+        Assert.True(File.Exists(Path.Combine(target, "Contacts", "Beta", "Pic.pbp")))
+        Assert.True(File.Exists(Path.Combine(target, "Default", "pic.jpg")))
+        Assert.False(Directory.Exists(contacts))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AnOldContactIsConvertedAndThenShows()
+        Dim old = Contact(contacts, "Omega", "Mobile.pbi", "42", "Full.pbi", "Omega Old", "Add.pbi", "Old Street", "Des.pbi", "old friend")
+        Picture(Path.Combine(old, "Pic.jpg"), 25, 25)
+        Dim f = Start()
+        Dim said = Answer(Sub() f.ListB.SelectedItem = "Omega", DialogResult.Yes, Work(Of SoldaNix.fConvert)(Sub(c) c.bOK.PerformClick()))
+        Assert.Equal(2, said.Count)
+        Assert.Equal({"Name.pbn", "FullName.pbi", "Mobile.pbi", "Home.pbi", "Other.pbi", "Address.pbi", "email.pbi", "Description.pbi", "Pic.pbp"}.OrderBy(Function(s) s),
+                     Directory.GetFiles(old).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(s) s))
+        f.ListB.SelectedItem = Nothing
+        Assert.Empty(Answer(Sub() [Select](f, "Omega")))
+        Assert.Equal({"Omega", "Omega Old", "Old Street", "old friend"}, {f.lName.Text, f.lFName.Text, f.lAddress.Text, f.lDes.Text})
+        Assert.Equal(25, f.picBox.BackgroundImage.Width)
+        f.Close()
+    End Sub
 End Class

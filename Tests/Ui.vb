@@ -60,6 +60,11 @@ Friend Module Ui
         Return said
     End Function
 
+    ''' <summary>An answer that works a dialog of type T as a user would.</summary>
+    Friend Function Work(Of T As Form)(act As Action(Of T)) As Action(Of Form)
+        Return Sub(f) act(CType(f, T))
+    End Function
+
     Private Iterator Function AllText(c As Control) As IEnumerable(Of String)
         For Each child As Control In c.Controls
             If child.Text <> "" Then Yield child.Text
@@ -105,6 +110,31 @@ Friend Module Ui
             Threading.Thread.Sleep(200)
         Loop
         Return ""
+    End Function
+
+    ''' <summary>Lets the message loop run for a moment, as a user's pace would.</summary>
+    Friend Sub Pause()
+        Dim sw = Stopwatch.StartNew()
+        Do While sw.ElapsedMilliseconds < 500
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Answers a file dialog by typing the file's path and pressing Open.</summary>
+    Friend Function ChooseFile(file As String) As Action(Of Form)
+        Return Sub(d)
+                   d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Answers a folder dialog by choosing the folder and pressing OK.</summary>
+    Friend Function ChooseFolder(dialog As Func(Of FolderBrowserDialog), folder As String) As Action(Of Form)
+        Return Sub(d)
+                   dialog().SelectedPath = folder
+                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
     End Function
 
     ''' <summary>A new empty folder for one test's files.</summary>
