@@ -48,16 +48,7 @@ Public Class ContactViewerTests
         Dim f = Open(Path.Combine(d, "Mobile.pbi"))
         ' As when ContactViewer.exe runs from install/Viewer: Phonebook.exe is in the folder above.
         f.GetType().GetField("currpath", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, Install)
-        Dim before = Process.GetProcesses().Select(Function(p) p.Id).ToList()
-        f.bEdit.PerformClick()
-        Dim started As String = Nothing
-        WaitFor(Function()
-                    For Each p In Process.GetProcesses().Where(Function(q) Not before.Contains(q.Id))
-                        Dim line = File.ReadAllText("/proc/" & p.Id & "/cmdline").Replace(ControlChars.NullChar, " ")
-                        If line.Contains("Phonebook.exe") Then started = line : p.Kill()
-                    Next
-                    Return started IsNot Nothing
-                End Function)
+        Dim started = Ui.Started("Phonebook.exe", Sub() f.bEdit.PerformClick())
         Assert.EndsWith("Phonebook.exe Alpha ", started)
         f.Close()
     End Sub

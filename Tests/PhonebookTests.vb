@@ -465,4 +465,18 @@ Public Class PhonebookTests
         Assert.Equal(25, f.picBox.BackgroundImage.Width)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub HelpStartsTheHelpProgramWithItsSwitch()
+        Dim f = Start()
+        Assert.EndsWith("Help.exe /Main ", Ui.Started("Help.exe", Sub() f.bHelp.PerformClick()))
+        Dim line As String = Nothing
+        Answer(Sub() f.bSettings.PerformClick(),
+               Work(Of SoldaNix.fSettings)(Sub(s)
+                                               line = Ui.Started("Help.exe", Sub() Raise(s, "fSettings_KeyDown", New KeyEventArgs(Keys.F1)))
+                                               s.Close()
+                                           End Sub))
+        Assert.EndsWith("Help.exe /Settings ", line)
+        f.Close()
+    End Sub
 End Class

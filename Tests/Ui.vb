@@ -137,6 +137,31 @@ Friend Module Ui
                End Sub
     End Function
 
+    ''' <summary>
+    ''' Runs action, then waits for a new process whose command line contains marker, ends it and
+    ''' returns its command line (Nothing when none started).
+    ''' </summary>
+    Friend Function Started(marker As String, action As Action) As String
+        Dim before = Process.GetProcesses().Select(Function(p) p.Id).ToList()
+        action()
+        Dim line As String = Nothing
+        WaitFor(Function()
+                    For Each p In Process.GetProcesses().Where(Function(q) Not before.Contains(q.Id))
+                        Dim text = ""
+                        Try
+                            text = File.ReadAllText("/proc/" & p.Id & "/cmdline").Replace(ControlChars.NullChar, " ")
+                        Catch ex As IOException
+                        End Try
+                        If text.Contains(marker) Then
+                            line = text
+                            p.Kill()
+                        End If
+                    Next
+                    Return line IsNot Nothing
+                End Function)
+        Return line
+    End Function
+
     ''' <summary>A new empty folder for one test's files.</summary>
     Friend Function NewFolder() As String
         Dim d = Path.Combine(Path.GetTempPath(), "pbtest-" & Guid.NewGuid().ToString("N"))
