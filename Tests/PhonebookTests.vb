@@ -199,6 +199,16 @@ Public Class PhonebookTests
     End Sub
 
     <Fact>
+    Public Sub PrintingToAPrinterWhenNoneIsInstalledSaysItCouldNotPrint()
+        Full("Alpha")
+        Dim f = Start()
+        [Select](f, "Alpha")
+        Dim said = Answer(Sub() f.bPrint.PerformClick(), Work(Of SoldaNix.fPrintPre)(Sub(p) p.bPrint.PerformClick()), DialogResult.OK)
+        Assert.Equal("Alrotro Contact Printer: Could not print this contact", said(1))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PreviewShowsTheCard()
         Full("Alpha")
         Dim f = Start()
@@ -220,8 +230,8 @@ Public Class PhonebookTests
                 a.Close()
             End Sub))
         Assert.Equal(": Alrotro Phonebook", about.lProduct.Text)
-        Assert.Equal(": 1.0.0.0", about.lVersion.Text)
-        Assert.Equal("Copyright © Alrotro", about.lcopyright.Text)
+        Assert.Equal(": 2.0.0.0", about.lVersion.Text)
+        Assert.Equal("© 2009-2010. A. N. Author. All rights reserved.", about.lcopyright.Text)
         Assert.StartsWith("A contact book", about.lDes.Text)
         Assert.Matches("^: [0-9.]+ (Bytes|KB|MB|GB)$", about.lSize.Text)
         f.Close()
