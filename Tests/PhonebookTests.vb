@@ -259,6 +259,8 @@ Public Class PhonebookTests
         Assert.Equal("Beta", f.tname.Text)
         Assert.Equal("Beta Smith", f.tfname.Text)
         Assert.Equal("Edit Beta ...", f.Labeladd.Text)
+        Assert.Equal(0, f.padd.Parent.Controls.GetChildIndex(f.padd))
+        Assert.Equal(root & "\Contacts\Beta\Pic.pbp", f.tPicPath.Text)
         f.Close()
     End Sub
 
