@@ -411,9 +411,10 @@ Public Class PhonebookTests
         Dim chosen = Path.Combine(root, "default.png")
         Picture(chosen, 20, 20)
         Dim f = Start()
+        Dim seen As New List(Of String)
         Answer(Sub() f.bSettings.PerformClick(),
                Work(Of SoldaNix.fSettings)(Sub(s)
-                                               Assert.Equal(root & "\Default\pic.jpg", s.tdefault.Text)
+                                               seen.Add(s.tdefault.Text)
                                                s.chktop.Checked = True : s.chkPicture.Checked = False : s.chkWhat.Checked = True
                                                Raise(s, "pEditBox_Click")
                                                s.bOK.PerformClick()
@@ -424,14 +425,16 @@ Public Class PhonebookTests
         Assert.False(Settings.Default.Picture)
         Assert.True(Settings.Default.StartupNote)
         Assert.False(f.picBox.Visible)
+        Assert.Equal(root & "\Default\pic.jpg", seen(0))
 
         Answer(Sub() Raise(f, "ToolStripMenuItem4_Click"),
                Work(Of SoldaNix.fSettings)(Sub(s)
                                                s.Bde.PerformClick()
-                                               Assert.Equal(Path.GetDirectoryName(Application.ExecutablePath) & "\Default\pic.jpg", s.tdefault.Text)
-                                               Assert.True(s.chkPicture.Checked And Not s.chktop.Checked)
+                                               seen.Add(s.tdefault.Text & " " & s.chkPicture.Checked & s.chktop.Checked)
                                                s.bCancel.PerformClick()
                                            End Sub))
+        ' Restore points at the picture bundled beside the program (here, the test runner's).
+        Assert.Equal(Path.GetDirectoryName(Application.ExecutablePath) & "\Default\pic.jpg TrueFalse", seen(1))
         f.Close()
     End Sub
 
@@ -440,11 +443,11 @@ Public Class PhonebookTests
         Full("Alpha") : Full("Beta")
         Dim target = NewFolder()
         Dim f = Start()
-        Dim moving As Boolean
+        Dim moving As Boolean, shown As String = Nothing
         Answer(Sub() f.bSettings.PerformClick(),
                Work(Of SoldaNix.fSettings)(Sub(s)
                                                s.bFChange.PerformClick()
-                                               Assert.Equal(target, s.tpath.Text)
+                                               shown = s.tpath.Text
                                                s.Close()
                                            End Sub),
                Work(Of SoldaNix.fSetup)(Sub(s)
@@ -454,6 +457,7 @@ Public Class PhonebookTests
                                         End Sub),
                ChooseFolder(Function() CType(Application.OpenForms("fSetup"), SoldaNix.fSetup).FolderD, target))
         Assert.True(moving)
+        Assert.Equal(target, shown)
         Assert.Equal(target, Settings.Default.Path)
         Assert.True(File.Exists(Path.Combine(target, "Contacts", "Alpha", "Name.pbn")))
         Assert.True(File.Exists(Path.Combine(target, "Contacts", "Beta", "Pic.pbp")))
