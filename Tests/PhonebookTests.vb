@@ -17,6 +17,7 @@ Public Class PhonebookTests
         Settings.Default.First = False
         Settings.Default.StartupNote = False
         Settings.Default.Picture = True
+        Settings.Default.TopMost = False
     End Sub
 
     ''' <summary>A contact with every file that the list reads.</summary>
@@ -421,6 +422,7 @@ Public Class PhonebookTests
                                            End Sub),
                ChooseFile(chosen))
         Assert.Equal(File.ReadAllBytes(chosen), File.ReadAllBytes(Path.Combine(root, "Default", "pic.jpg")))
+        Settings.Default.Reload()
         Assert.True(Settings.Default.TopMost)
         Assert.False(Settings.Default.Picture)
         Assert.True(Settings.Default.StartupNote)

@@ -101,6 +101,7 @@ Public Class fSettings
         My.Settings.TopMost = chktop.Checked
         My.Settings.Picture = chkPicture.Checked
         My.Settings.StartupNote = chkWhat.Checked
+        My.Settings.Save()
         'Change the form level
         TopMost = My.Settings.TopMost
         'Hide the contact picture
