@@ -9,7 +9,8 @@ runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 run=(mono "$runner" Tests/bin/Tests.dll -noshadow "$@")
 [ -n "$DISPLAY" ] || run=(xvfb-run -a "${run[@]}")
 "${run[@]}" | tee /tmp/xunit.out
+status=${PIPESTATUS[0]}
 line=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/xunit.out | tail -1)
 read -r total errors failed skipped <<<"$(echo "$line" | tr -dc '0-9 ' | tr -s ' ')"
 echo "$((total - errors - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
-[ "$((failed + errors))" = 0 ]
+[ "$status" = 0 ] && [ -n "$line" ] && [ "$((failed + errors))" = 0 ]
