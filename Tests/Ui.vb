@@ -74,11 +74,11 @@ Friend Module Ui
         Next
     End Function
 
-    ''' <summary>Lets the message loop run until the condition holds or five seconds pass.</summary>
-    Friend Function WaitFor(condition As Func(Of Boolean)) As Boolean
+    ''' <summary>Lets the message loop run until the condition holds or the time (five seconds) passes.</summary>
+    Friend Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 5000) As Boolean
         Dim sw = Stopwatch.StartNew()
         Do Until condition()
-            If sw.ElapsedMilliseconds > 5000 Then Return False
+            If sw.ElapsedMilliseconds > milliseconds Then Return False
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
@@ -114,11 +114,7 @@ Friend Module Ui
 
     ''' <summary>Lets the message loop run for a moment, as a user's pace would.</summary>
     Friend Sub Pause()
-        Dim sw = Stopwatch.StartNew()
-        Do While sw.ElapsedMilliseconds < 500
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        WaitFor(Function() False, 500)
     End Sub
 
     ''' <summary>Answers a file dialog by typing the file's path and pressing Open.</summary>
