@@ -176,15 +176,14 @@ Public Class PhonebookTests
     End Sub
 
     <Fact>
-    Public Sub PrintHidesEmptyFieldsAndPrintsToAFile()
+    Public Sub PrintHidesEmptyFieldsAndPrintsTheCardToAFile()
         Full("Alpha")
         Dim f = Start()
         [Select](f, "Alpha")
         Dim output = Path.Combine(root, "card.png")
         Dim hidden As Boolean, shown As Boolean
-        Answer(Sub() f.bPrint.PerformClick(), New Action(Of Form)(
-            Sub(print)
-                Dim p = CType(print, SoldaNix.fPrintPre)
+        Answer(Sub() f.bPrint.PerformClick(), Work(Of SoldaNix.fPrintPre)(
+            Sub(p)
                 hidden = p.lOther.Visible OrElse p.lOther2.Visible
                 shown = p.lMobile.Visible
                 p.chkFile.Checked = True
@@ -193,18 +192,33 @@ Public Class PhonebookTests
             End Sub))
         Assert.False(hidden)
         Assert.True(shown)
-        Using card = Image.FromFile(output)
-            Assert.True(card.Width > 100)
+        ' The card's texts (dark) and the contact's picture (red) are drawn, not only its background.
+        Using card As New Bitmap(output)
+            Dim colours = From x In Enumerable.Range(0, card.Width), y In Enumerable.Range(0, card.Height) Select card.GetPixel(x, y)
+            Assert.Contains(colours, Function(c) c.R < 80 AndAlso c.G < 80 AndAlso c.B < 80)
+            Assert.Contains(colours, Function(c) c.R > 200 AndAlso c.G < 60 AndAlso c.B < 60)
         End Using
         f.Close()
     End Sub
 
     <Fact>
-    Public Sub PrintingToAPrinterWhenNoneIsInstalledSaysItCouldNotPrint()
+    Public Sub PrintingToThePrinterGivesAPdfAndAFailedPrintSaysSo()
         Full("Alpha")
         Dim f = Start()
         [Select](f, "Alpha")
+        ' The PDF printer files each page in ~/PDF of the printing user's account.
+        Dim printed = Path.Combine(File.ReadAllLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
+        Dim before = If(Directory.Exists(printed), Directory.GetFiles(printed, "*.pdf").Length, 0)
         Dim said = Answer(Sub() f.bPrint.PerformClick(), Work(Of SoldaNix.fPrintPre)(Sub(p) p.bPrint.PerformClick()), DialogResult.OK)
+        Assert.Equal(1, said.Count)
+        Assert.True(WaitFor(Function() Directory.Exists(printed) AndAlso Directory.GetFiles(printed, "*.pdf").Length > before, 20000))
+        ' A picture file without a name cannot be written.
+        said = Answer(Sub() f.bPrint.PerformClick(), Work(Of SoldaNix.fPrintPre)(
+            Sub(p)
+                p.chkFile.Checked = True
+                p.tPFName.Text = ""
+                p.bPrint.PerformClick()
+            End Sub), DialogResult.OK)
         Assert.Equal("Alrotro Contact Printer: Could not print this contact", said(1))
         f.Close()
     End Sub
@@ -214,9 +228,9 @@ Public Class PhonebookTests
         Full("Alpha")
         Dim f = Start()
         [Select](f, "Alpha")
-        Dim said = Answer(Sub() f.bPrint.PerformClick(), New Action(Of Form)(Sub(print) CType(print, SoldaNix.fPrintPre).bPre.PerformClick()), DialogResult.OK, DialogResult.OK, DialogResult.OK)
-        ' The preview window with its page; Mono's preview then says that no printer is installed.
+        Dim said = Answer(Sub() f.bPrint.PerformClick(), Work(Of SoldaNix.fPrintPre)(Sub(p) p.bPre.PerformClick()), DialogResult.OK, DialogResult.OK)
         Assert.StartsWith(": Page 1", said(1))
+        Assert.DoesNotContain(said, Function(s) s.Contains("No printers are installed."))
         f.Close()
     End Sub
 

@@ -62,8 +62,25 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Private Function Snapshot() As Bitmap
             Dim picture As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
             Form.DrawToBitmap(picture, New Rectangle(Point.Empty, Form.ClientSize))
+            DrawChildren(Form, picture, Point.Empty)
             Return picture
         End Function
+
+        ''' <summary>Mono's DrawToBitmap paints a control without its children: this draws each
+        ''' visible child at its place in the parent's client area (at origin), the back one first,
+        ''' and then its own children.</summary>
+        Private Shared Sub DrawChildren(parent As Control, picture As Bitmap, origin As Point)
+            For i = parent.Controls.Count - 1 To 0 Step -1
+                Dim child = parent.Controls(i)
+                If child.Visible Then
+                    Dim place As New Point(origin.X + child.Left, origin.Y + child.Top)
+                    child.DrawToBitmap(picture, New Rectangle(place, child.Size))
+                    ' The client area sits inside the child's border.
+                    place.Offset((child.Width - child.ClientSize.Width) \ 2, (child.Height - child.ClientSize.Height) \ 2)
+                    DrawChildren(child, picture, place)
+                End If
+            Next
+        End Sub
 
         Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
             Using picture = Snapshot()
