@@ -455,6 +455,30 @@ Public Class PhonebookTests
     End Sub
 
     <Fact>
+    Public Sub KeepOnTopAndShowPictureFollowOKAndTheNextStart()
+        Dim f = Start()
+        Dim choose = Sub(top As Boolean, picture As Boolean)
+                         Answer(Sub() f.bSettings.PerformClick(),
+                                Work(Of SoldaNix.fSettings)(Sub(s)
+                                                                s.chktop.Checked = top : s.chkPicture.Checked = picture
+                                                                s.bOK.PerformClick()
+                                                            End Sub))
+                     End Sub
+        choose(True, False)
+        Assert.True(f.TopMost)
+        Assert.False(f.picBox.Visible)
+        f.Close()
+        Settings.Default.Reload()
+        f = Start()
+        Assert.True(f.TopMost)
+        Assert.False(f.picBox.Visible)
+        choose(False, True)
+        Assert.False(f.TopMost)
+        Assert.True(f.picBox.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ChangingTheFolderMovesEveryContactAndTheDefaultPicture()
         Full("Alpha") : Full("Beta")
         Dim target = NewFolder()

@@ -28,6 +28,10 @@ Partial Public Class fMain
         End If
 
 
+        ' The saved settings: keep on top and show the contact picture.
+        TopMost = My.Settings.TopMost
+        picBox.Visible = My.Settings.Picture
+
         pWelcome.BringToFront()
         ' The full contact list is loaded before focus goes to the search box, so it is ready when
         ' startup finishes.

@@ -103,7 +103,7 @@ Public Class fSettings
         My.Settings.StartupNote = chkWhat.Checked
         My.Settings.Save()
         'Change the form level
-        TopMost = My.Settings.TopMost
+        fMain.TopMost = My.Settings.TopMost
         'Hide the contact picture
         fMain.picBox.Visible = My.Settings.Picture
         'Close this form
