@@ -421,7 +421,7 @@ Public Class PhonebookTests
     End Sub
 
     <Fact>
-    Public Sub SettingsChangeTheDefaultPictureAndSaveTheChecks()
+    Public Sub SettingsChangeTheDefaultPictureAndSaveTheChecksThatTheMainWindowFollows()
         Full("Alpha")
         Dim chosen = Path.Combine(root, "default.png")
         Picture(chosen, 20, 20)
@@ -441,6 +441,7 @@ Public Class PhonebookTests
         Assert.False(Settings.Default.Picture)
         Assert.True(Settings.Default.StartupNote)
         Assert.False(f.picBox.Visible)
+        Assert.True(f.TopMost)
         Assert.Equal(root & "\Default\pic.jpg", seen(0))
 
         Answer(Sub() Raise(f, "ToolStripMenuItem4_Click"),
@@ -451,28 +452,18 @@ Public Class PhonebookTests
                                            End Sub))
         ' Restore points at the picture bundled beside the program (here, the test runner's).
         Assert.Equal(Path.GetDirectoryName(Application.ExecutablePath) & "\Default\pic.jpg TrueFalse", seen(1))
-        f.Close()
-    End Sub
 
-    <Fact>
-    Public Sub KeepOnTopAndShowPictureFollowOKAndTheNextStart()
-        Dim f = Start()
-        Dim choose = Sub(top As Boolean, picture As Boolean)
-                         Answer(Sub() f.bSettings.PerformClick(),
-                                Work(Of SoldaNix.fSettings)(Sub(s)
-                                                                s.chktop.Checked = top : s.chkPicture.Checked = picture
-                                                                s.bOK.PerformClick()
-                                                            End Sub))
-                     End Sub
-        choose(True, False)
-        Assert.True(f.TopMost)
-        Assert.False(f.picBox.Visible)
+        ' The next start takes keep on top and show picture from the saved settings.
         f.Close()
         Settings.Default.Reload()
         f = Start()
         Assert.True(f.TopMost)
         Assert.False(f.picBox.Visible)
-        choose(False, True)
+        Answer(Sub() f.bSettings.PerformClick(),
+               Work(Of SoldaNix.fSettings)(Sub(s)
+                                               s.chktop.Checked = False : s.chkPicture.Checked = True
+                                               s.bOK.PerformClick()
+                                           End Sub))
         Assert.False(f.TopMost)
         Assert.True(f.picBox.Visible)
         f.Close()
