@@ -148,7 +148,8 @@ Public Class fMain
     End Sub
 
     Private Sub ListB_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListB.SelectedIndexChanged
-        web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
+        ' Clearing the list for a new search also lands here, with nothing selected.
+        If ListB.SelectedItem IsNot Nothing Then web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
     End Sub
 
     Private Sub BBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBack.Click
