@@ -23,7 +23,7 @@ Namespace My
                     My.Forms.fMain.picB.BringToFront()
                     My.Forms.fMain.picB.ImageLocation = My.Forms.fMain.tFile.Text
                 Else
-                    ' A failed read lands in the empty Catch, leaving earlier content and title.
+                    ' A failed read lands in the Catch, which says so; earlier content and title stay.
                     My.Forms.fMain.tValue.Text = My.Computer.FileSystem.ReadAllText(My.Forms.fMain.tFile.Text)
                     My.Forms.fMain.tValue.Visible = True
                     My.Forms.fMain.pbox.Visible = False
@@ -32,7 +32,7 @@ Namespace My
                 My.Forms.fMain.Text = My.Forms.fMain.litem.Text & " : Contact Viewer"
                 My.Forms.fMain.Focus()
             Catch ex As Exception
-
+                MsgBox("Could not find any detail", MsgBoxStyle.Information, "Contact Viewer")
             End Try
         End Sub
     End Class
