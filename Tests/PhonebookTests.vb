@@ -364,6 +364,16 @@ Public Class PhonebookTests
         f.bReset.PerformClick()
         f.bSave.PerformClick()
         Assert.Equal(File.ReadAllBytes(Path.Combine(root, "Default", "pic.jpg")), File.ReadAllBytes(Path.Combine(Folder("Alfa"), "Pic.pbp")))
+
+        ' Another contact's name is refused, and neither contact changes.
+        Full("Beta")
+        f.bVAll.PerformClick()
+        [Select](f, "Alfa")
+        f.bEdit.PerformClick()
+        f.tname.Text = "Beta"
+        Assert.Equal({"Adding contact: Please check the details you entered are correct"}, Answer(Sub() f.bSave.PerformClick(), DialogResult.OK))
+        Assert.Equal("999", File.ReadAllText(Path.Combine(Folder("Alfa"), "Mobile.pbi")))
+        Assert.Equal("Beta", File.ReadAllText(Path.Combine(Folder("Beta"), "Name.pbn")))
         f.Close()
     End Sub
 

@@ -179,7 +179,8 @@ Partial Public Class fMain
             End If
             Saved = True
         ElseIf [Add] = False Then 'Save editing
-            If tname.Text <> Nothing Then
+            ' As when adding, another contact's name is refused rather than overwritten.
+            If tname.Text <> Nothing And (LCase(tname.Text) = LCase(ListB.SelectedItem) Or My.Computer.FileSystem.DirectoryExists(My.Settings.Path & "\Contacts\" + tname.Text) <> True) Then
                 Dim lNamef As String = tname.Text
                 ' The rename runs only when no folder has the new name yet, and it must come
                 ' before the writes below because they target the new path. An unchanged name
