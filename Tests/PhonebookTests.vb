@@ -472,6 +472,9 @@ Public Class PhonebookTests
         Answer(Sub() f.bSettings.PerformClick(),
                Work(Of SoldaNix.fSettings)(Sub(s)
                                                s.chktop.Checked = False : s.chkPicture.Checked = True
+                                               ' A drag by the window's surface chooses no picture.
+                                               Raise(s, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                                               Raise(s, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0))
                                                s.bOK.PerformClick()
                                            End Sub))
         Assert.False(f.TopMost)
@@ -489,7 +492,10 @@ Public Class PhonebookTests
                Work(Of SoldaNix.fSettings)(Sub(s)
                                                s.bFChange.PerformClick()
                                                shown = s.tpath.Text
-                                               s.Close()
+                                               ' A drag and OK after the move choose no picture.
+                                               Raise(s, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                                               Raise(s, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0))
+                                               s.bOK.PerformClick()
                                            End Sub),
                Work(Of SoldaNix.fSetup)(Sub(s)
                                             s.bFChange.PerformClick()
@@ -504,6 +510,23 @@ Public Class PhonebookTests
         Assert.True(File.Exists(Path.Combine(target, "Contacts", "Beta", "Pic.pbp")))
         Assert.True(File.Exists(Path.Combine(target, "Default", "pic.jpg")))
         Assert.False(Directory.Exists(contacts))
+
+        ' A move that fails (here, the Default folder is gone) says so and keeps the folder.
+        Directory.Delete(Path.Combine(target, "Default"), True)
+        Dim said = Answer(Sub() f.bSettings.PerformClick(),
+               Work(Of SoldaNix.fSettings)(Sub(s)
+                                               s.bFChange.PerformClick()
+                                               s.Close()
+                                           End Sub),
+               Work(Of SoldaNix.fSetup)(Sub(s)
+                                            s.bFChange.PerformClick()
+                                            s.bOK.PerformClick()
+                                        End Sub),
+               ChooseFolder(Function() CType(Application.OpenForms("fSetup"), SoldaNix.fSetup).FolderD, NewFolder()),
+               DialogResult.OK)
+        Assert.StartsWith("Contact folder: ", said(3))
+        Settings.Default.Reload()
+        Assert.Equal(target, Settings.Default.Path)
         f.Close()
     End Sub
 

@@ -92,7 +92,8 @@ Public Class fSettings
 
     Private Sub bOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOK.Click
         'Save the configuration
-        If sys.Enabled = True Then
+        ' A drag also leaves sys enabled, so the picture is copied only when it is another file.
+        If sys.Enabled = True And tdefault.Text <> My.Settings.Path & "\Default\pic.jpg" Then
             'Realse the resource instance (Decrease memory usage)
             pEditB.Dispose()
             'Replace a picture
@@ -132,8 +133,11 @@ Public Class fSettings
         fSetup.Dispose()
         ' The Dispose call above makes My.Forms create a fresh fSetup, so the dialog opens in its
         ' initial state.
+        Dim before As String = My.Settings.Path & "\Default\pic.jpg"
         fSetup.ShowDialog(fMain)
-        ' The setup dialog may have changed the folder, so the path is read again.
+        ' The setup dialog may have changed the folder, so the path is read again, and the
+        ' default picture, unless another was chosen, is the one in the new folder.
+        If tdefault.Text = before Then tdefault.Text = My.Settings.Path & "\Default\pic.jpg"
         tpath.Text = My.Settings.Path
     End Sub
 

@@ -76,8 +76,9 @@ Public Class fSetup
         For Each item In My.Computer.FileSystem.GetDirectories(My.Settings.Path & "\Contacts", FileIO.SearchOption.SearchTopLevelOnly)
             max = max + 1
         Next
-        My.Computer.FileSystem.MoveDirectory(My.Settings.Path & "\Default", tpath.Text & "\Default", True)
-        My.Computer.FileSystem.CreateDirectory(tpath.Text & "\Contacts")
+        ' e.Argument is the new folder, read from tpath on the form's thread.
+        My.Computer.FileSystem.MoveDirectory(My.Settings.Path & "\Default", e.Argument & "\Default", True)
+        My.Computer.FileSystem.CreateDirectory(e.Argument & "\Contacts")
 
         val = 0
         For Each dir As String In My.Computer.FileSystem.GetDirectories(My.Settings.Path & "\Contacts", FileIO.SearchOption.SearchTopLevelOnly)
@@ -86,7 +87,7 @@ Public Class fSetup
             status = "Moving contact : " & name & " ..."
             ' Overwrite is True, so moving into a folder that already has contacts merges them;
             ' same-named files are replaced.
-            My.Computer.FileSystem.MoveDirectory(dir, tpath.Text & "\Contacts\" & name, True)
+            My.Computer.FileSystem.MoveDirectory(dir, e.Argument & "\Contacts\" & name, True)
             val = val + 1
         Next
         Try
@@ -111,7 +112,7 @@ Public Class fSetup
             bCancel.Enabled = False
             bclose.Enabled = False
             bFChange.Enabled = False
-            BackgroundMove.RunWorkerAsync()
+            BackgroundMove.RunWorkerAsync(tpath.Text)
             tUpdate.Enabled = True
             lto.Text = "Folder : " & tpath.Text
         Else
@@ -127,9 +128,13 @@ Public Class fSetup
         tUpdate.Enabled = False
 
         ' The new path is saved only here, because DoWork reads My.Settings.Path as the source
-        ' folder.
-        My.Settings.Path = tpath.Text
-        My.Settings.Save()
+        ' folder, and only when the move went through.
+        If e.Error Is Nothing Then
+            My.Settings.Path = tpath.Text
+            My.Settings.Save()
+        Else
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "Contact folder")
+        End If
 
         Me.Close()
 
