@@ -129,7 +129,7 @@ Partial Public Class fMain
         If Not saved Then
             ' Yes returns to the add panel to keep editing. No, or an already saved contact, ends
             ' the process with End, which skips normal form closing.
-            If MsgBox("The contact " + tname.Text + " is not saved. Do you want to continue editing save?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Contact not saved") = MsgBoxResult.Yes Then
+            If MsgBox("The contact " + tname.Text + " is not saved. Do you want to continue editing save?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Contact not saved") = MsgBoxResult.Yes Then
 
                 padd.BringToFront()
 

@@ -21,7 +21,7 @@ Public Class fProp
         Else
             'unhide the file
             ' Show the file.
-            System.IO.File.SetAttributes(Path, System.IO.FileAttributes.Archive)
+            System.IO.File.SetAttributes(Path, System.IO.File.GetAttributes(Path) And Not System.IO.FileAttributes.Hidden)
             ' Let the user know it worked.
             Console.WriteLine("The {0} file is no longer hidden.", Path)
         End If
