@@ -143,8 +143,7 @@ Public Class HelpTests
         f.BRefresh.PerformClick()
         Assert.Equal({"Back", "Forward", "Reload None"}, visited)
         Dim left = f.Left, width = f.Width
-        Raise(f, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Raise(f, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 40, 10, 0))
+        Drag(f, 30)
         Assert.Equal(left + 30, f.Left)
         Raise(f, "bResize_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Raise(f, "bResize_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 25, 5, 0))

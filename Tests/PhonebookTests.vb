@@ -283,8 +283,7 @@ Public Class PhonebookTests
     Public Sub TheWindowMovesAndResizes()
         Dim f = Start()
         Dim left = f.Left, width = f.Width
-        Raise(f, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Raise(f, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0))
+        Drag(f, 40)
         Assert.Equal(left + 40, f.Left)
         Raise(f, "bResize_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Raise(f, "bResize_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 35, 5, 0))
@@ -473,8 +472,7 @@ Public Class PhonebookTests
                Work(Of SoldaNix.fSettings)(Sub(s)
                                                s.chktop.Checked = False : s.chkPicture.Checked = True
                                                ' A drag by the window's surface chooses no picture.
-                                               Raise(s, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-                                               Raise(s, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0))
+                                               Drag(s, 40)
                                                s.bOK.PerformClick()
                                            End Sub))
         Assert.False(f.TopMost)
@@ -493,8 +491,7 @@ Public Class PhonebookTests
                                                s.bFChange.PerformClick()
                                                shown = s.tpath.Text
                                                ' A drag and OK after the move choose no picture.
-                                               Raise(s, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-                                               Raise(s, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0))
+                                               Drag(s, 40)
                                                s.bOK.PerformClick()
                                            End Sub),
                Work(Of SoldaNix.fSetup)(Sub(s)

@@ -24,6 +24,12 @@ Friend Module Ui
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Drags a form by its surface through its own MouseDown and MouseUp handlers: pressed at (10, 10), released dx further right.</summary>
+    Friend Sub Drag(form As Form, dx As Integer)
+        Raise(form, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Raise(form, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10 + dx, 10, 0))
+    End Sub
+
     ''' <summary>
     ''' Runs action; each modal dialog it opens (but the splash, which closes itself) is read (its
     ''' title and every text on it) and then given the next answer: a DialogResult that closes it,
