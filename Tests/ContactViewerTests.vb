@@ -65,13 +65,15 @@ Public Class ContactViewerTests
 
     <Fact>
     Public Sub ASecondStartHandsItsFileToTheOpenWindow()
-        Dim d = Contact(NewFolder(), "Alpha", "Mobile.pbi", "1", "Home.pbi", "2")
-        Using first = Start("Viewer/ContactViewer.exe", Path.Combine(d, "Mobile.pbi"))
-            Assert.NotEqual("", Window("Mobile : Contact Viewer"))
-            Using second = Start("Viewer/ContactViewer.exe", Path.Combine(d, "Home.pbi"))
+        ' Files that no test in this process opens: a form closed here can keep its window on
+        ' the display until this process reads its events again, and would be found instead.
+        Dim d = Contact(NewFolder(), "Alpha", "Home.pbi", "1", "Address.pbi", "2")
+        Using first = Start("Viewer/ContactViewer.exe", Path.Combine(d, "Home.pbi"))
+            Assert.NotEqual("", Window("Home : Contact Viewer"))
+            Using second = Start("Viewer/ContactViewer.exe", Path.Combine(d, "Address.pbi"))
                 Assert.True(second.WaitForExit(10000))
             End Using
-            Assert.NotEqual("", Window("Home : Contact Viewer"))
+            Assert.NotEqual("", Window("Address : Contact Viewer"))
             Assert.False(first.HasExited)
             first.Kill()
         End Using
