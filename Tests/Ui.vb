@@ -26,8 +26,8 @@ Friend Module Ui
 
     ''' <summary>Drags a form by its surface through its own MouseDown and MouseUp handlers: pressed at (10, 10), released dx further right.</summary>
     Friend Sub Drag(form As Form, dx As Integer)
-        Raise(form, "fMain_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Raise(form, "fMain_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10 + dx, 10, 0))
+        Raise(form, form.Name & "_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Raise(form, form.Name & "_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10 + dx, 10, 0))
     End Sub
 
     ''' <summary>

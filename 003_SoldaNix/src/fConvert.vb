@@ -19,7 +19,7 @@ Public Class fConvert
         Me.bHelp.Image = icon1.ToBitmap
 
     End Sub
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fConvert_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ' The hidden X and Y boxes hold the press point as text for MouseUp to read back.
         Me.X.Text = e.Location.X
         Me.Y.Text = e.Location.Y
@@ -27,7 +27,7 @@ Public Class fConvert
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fConvert_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         ' sys.Enabled works as a flag. MouseDown clears it and MouseUp sets it again, so each
         ' press moves the form at most once.
         If Me.sys.Enabled = False Then

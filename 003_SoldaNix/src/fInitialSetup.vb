@@ -54,7 +54,7 @@ Public Class fInitialSetup
     ''' The window moves once on release, by the distance between press and release; sys.Enabled
     ''' False marks a pending drag.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fInitialSetup_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         X.Text = e.Location.X
         Y.Text = e.Location.Y
@@ -62,7 +62,7 @@ Public Class fInitialSetup
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fInitialSetup_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If (Not sys.Enabled) Then
             
             Me.Cursor = Cursors.Arrow

@@ -113,7 +113,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub splitMain_Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles splitMain.Paint
+    Private Sub splitMain_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles splitMain.Paint
 
     End Sub
 

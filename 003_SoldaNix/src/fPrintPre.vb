@@ -50,7 +50,7 @@ Public Class fPrintPre
     End Sub
 
     'for form moving
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fPrintPre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         X.Text = CStr(e.Location.X)
         Y.Text = CStr(e.Location.Y)
@@ -59,7 +59,7 @@ Public Class fPrintPre
 
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fPrintPre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
 
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow

@@ -46,7 +46,7 @@ Public Class fProp
     End Sub
 
     ' This sub handles drag functions..
-    Private Sub fMain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fProp_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         ' The press point is kept in the hidden X and Y boxes, and sys.Enabled = False marks a
         ' drag in progress; the form has no control box, so this is how it is moved.
         X.Text = e.Location.X
@@ -55,7 +55,7 @@ Public Class fProp
         Me.Cursor = Windows.Forms.Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fProp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Windows.Forms.Cursors.Arrow
             ' Moves the form by how far the mouse travelled between press and release.

@@ -31,7 +31,7 @@ Public Class fSettings
         bPChange.Image = dir.ToBitmap
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fSettings_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         'Move the form
         X.Text = e.Location.X
         Y.Text = e.Location.Y
@@ -41,7 +41,7 @@ Public Class fSettings
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fSettings_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             ' X and Y hold the press point in client coordinates, so the form moves by the drag
