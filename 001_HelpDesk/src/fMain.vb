@@ -128,12 +128,10 @@ Public Class fMain
         ListB.Items.Clear()
         ListB.Enabled = True
         Dim result As String
-        Dim s2 As String
         ' Only .htm files directly in the program folder are read, matched case-insensitively
         ' against raw text, markup included.
         For Each result In My.Computer.FileSystem.GetFiles(currPath, FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
-            s2 = My.Computer.FileSystem.ReadAllText(result).ToLower
-            If s2.Contains(tFind.Text.ToLower) Then
+            If My.Computer.FileSystem.ReadAllText(result).ToLower.Contains(tFind.Text.ToLower) Then
                 Dim s3 As String = My.Computer.FileSystem.GetFileInfo(result).Name
                 ' "FAQ.htm" becomes "FAQ"; the selection handler adds ".htm" back.
                 s3 = s3.Remove(s3.Length - 4, 4)

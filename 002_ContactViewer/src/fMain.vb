@@ -8,10 +8,8 @@ Public Class fMain
     Handles MyBase.Load
         'Read exe argument
         Dim varArg As String
-        Dim bOKIcon As New Icon(My.Resources.OK, 3, 3)
-        bOK.Image = bOKIcon.ToBitmap
-        Dim bEditIcon As New Icon(My.Resources.Edit, 3, 3)
-        bEdit.Image = bEditIcon.ToBitmap
+        bOK.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap
+        bEdit.Image = New Icon(My.Resources.Edit, 3, 3).ToBitmap
         ' With several arguments only the last one is kept.
         For Each varArg In My.Application.CommandLineArgs
             tFile.Text = varArg

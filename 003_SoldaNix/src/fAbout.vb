@@ -12,8 +12,7 @@ Public Class fAbout
     End Sub
     Private Sub fAbout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Takes the image in the OK icon whose size is closest to 3 by 3.
-        Dim ic As New Icon(My.Resources.OK, 3, 3)
-        bOk.Image = ic.ToBitmap
+        bOk.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap
         lDes.Text = My.Application.Info.Description
         lProduct.Text = ": " + My.Application.Info.ProductName
         lVersion.Text = ": " + My.Application.Info.Version.ToString
@@ -41,9 +40,7 @@ Public Class fAbout
                 End If
             End If
         End If
-        Dim i As Icon
-        i = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath)
-        pIcon.BackgroundImage = i.ToBitmap
+        pIcon.BackgroundImage = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath).ToBitmap
     End Sub
     ''' <summary>
     ''' Scales WorkingSet to the largest unit that stays under 1024 and keeps the first five

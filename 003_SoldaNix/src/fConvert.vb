@@ -13,10 +13,8 @@ Public Class fConvert
 
     Private Sub fConvert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim icon As New Icon(My.Resources.OK, 3, 3)
-        Me.bOK.Image = icon.ToBitmap
-        Dim icon1 As New Icon(My.Resources.Help, 3, 3)
-        Me.bHelp.Image = icon1.ToBitmap
+        Me.bOK.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap
+        Me.bHelp.Image = New Icon(My.Resources.Help, 3, 3).ToBitmap
 
     End Sub
     Private Sub fConvert_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown

@@ -13,14 +13,11 @@ Public Class fInitialSetup
 
     Private Sub fInitialSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tpath.Text = My.Settings.Path
-        Dim kk As New Icon(My.Resources.OK, 3, 3)
-        bOK.Image = kk.ToBitmap()
+        bOK.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap()
 
-        Dim xs As New Icon(My.Resources.Help, 3, 3)
-        bHelp.Image = xs.ToBitmap()
+        bHelp.Image = New Icon(My.Resources.Help, 3, 3).ToBitmap()
 
-        Dim folder As New Icon(My.Resources.Folder, 3, 3)
-        bFChange.Image = folder.ToBitmap()
+        bFChange.Image = New Icon(My.Resources.Folder, 3, 3).ToBitmap()
     End Sub
     
     ''' <summary>
@@ -74,8 +71,7 @@ Public Class fInitialSetup
     End Sub
 
     Private Sub bFChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bFChange.Click
-        Dim res As DialogResult = FolderD.ShowDialog
-        If (res = DialogResult.OK) Then
+        If FolderD.ShowDialog = DialogResult.OK Then
             tpath.Text = FolderD.SelectedPath
         End If
 

@@ -70,9 +70,8 @@ Partial Public Class fMain
             problematic = True
         End Try
         'Check if the pictures is exists
-        Dim proinfo As Boolean = My.Computer.FileSystem.FileExists(My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp")
         'Insert the pictue into the picture box
-        If proinfo = True Then
+        If My.Computer.FileSystem.FileExists(My.Settings.Path & "\Contacts\" + ListB.SelectedItem + "\Pic.pbp") Then
             ' The photo loads into picB. picBox keeps the loading image until picB_LoadCompleted
             ' copies the result over. With no Pic.pbp, the loading image stays.
             picB.BringToFront()
@@ -83,12 +82,10 @@ Partial Public Class fMain
         If problematic = True And ListB.SelectedItem <> Nothing Then
 
             'Attempt to see whether the file is in an outdated or unknown format of the contact information.
-            Dim response As Boolean = MsgBox("This contact information is invalid or in an earlier version." & vbNewLine &
-                                             "Do you want to update?", MsgBoxStyle.Information + MsgBoxStyle.YesNo,
-                                             "Contact update") = MsgBoxResult.Yes
-
             'Update
-            If response = True Then
+            If MsgBox("This contact information is invalid or in an earlier version." & vbNewLine &
+                      "Do you want to update?", MsgBoxStyle.Information + MsgBoxStyle.YesNo,
+                      "Contact update") = MsgBoxResult.Yes Then
                 Me.tFind.Focus()
                 fConvert.ShowDialog()
             End If
@@ -203,7 +200,6 @@ Partial Public Class fMain
                 My.Computer.FileSystem.WriteAllText(My.Settings.Path & "\Contacts\" & tname.Text & "\Description.pbi", tdes.Text, False)
                 picB.ImageLocation = Nothing
                 pEditB.ImageLocation = Nothing
-                pEditB.ImageLocation = Nothing
                 ' bclear.Enabled marks a picture choice. bReset and bChange set it True and bEdit
                 ' sets it False afterwards, so on edit the picture is copied only when the user
                 ' reset or changed it.
@@ -309,13 +305,12 @@ Partial Public Class fMain
             'to measure how many letters were entered into tFind textbox
             For Each lists As String In ListB.Items
                 'To seek if there is any item in the list begins with the entered letters on the tFind texbox
-                Dim partstring As String = lists
                 Try
                     ' Remove keeps only the first search characters, so this is a case-insensitive
                     ' prefix match. With "an" typed, search is 2 and "Anna".Remove(2, 2) gives
                     ' "An", which matches. An item shorter than the typed text makes the count
                     ' negative, so Remove throws and the empty Catch skips that item.
-                    If partstring.Remove(search, lists.Length - search).ToLower = tFind.Text.ToLower Then
+                    If lists.Remove(search, lists.Length - search).ToLower = tFind.Text.ToLower Then
                         'Once it detected a file begin with the name that has the letters as shown in the tFind textbox, the list item will be selected and shown in the listbox
 
                         'Crash protection

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Collections.ObjectModel
 
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
@@ -53,8 +52,6 @@ Partial Public Class fMain
     ''' </summary>
     Private Sub Bgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bGO.Click
         Dim i As Integer = 0
-        Dim s As String
-        Dim ls As ReadOnlyCollection(Of String)
         Cursor = Cursors.WaitCursor
         Me.Refresh()
         ListB.Items.Clear()
@@ -82,10 +79,8 @@ Partial Public Class fMain
             End If
         End If
 
-        s = tFind.Text
         ' True makes the content search ignore case. It runs even when the search box is empty.
-        ls = My.Computer.FileSystem.FindInFiles(My.Settings.Path + "\Contacts", s, True, FileIO.SearchOption.SearchAllSubDirectories)
-        For Each st As String In ls
+        For Each st As String In My.Computer.FileSystem.FindInFiles(My.Settings.Path + "\Contacts", tFind.Text, True, FileIO.SearchOption.SearchAllSubDirectories)
             Dim fil As String
             ' A hit is reported by the folder that holds the matched file, because contacts are
             ' folders, not files.

@@ -43,22 +43,14 @@ Partial Public Class fMain
 
         ' The icon constructor picks the image in the resource closest to the requested size, and
         ' that image becomes the button picture.
-        Dim aIcon As New Icon(My.Resources.add, 3, 3)
-        bAdd.Image = aIcon.ToBitmap()
-        Dim bIcon As New Icon(My.Resources.Folder, 3, 3)
-        bFolder.Image = bIcon.ToBitmap()
-        Dim cIcon As New Icon(My.Resources.Settings, 3, 3)
-        bSettings.Image = cIcon.ToBitmap()
-        Dim dIcon As New Icon(My.Resources.Help, 3, 3)
-        bHelp.Image = dIcon.ToBitmap()
-        Dim eIcon As New Icon(My.Resources.Edit, 3, 3)
-        bEdit.Image = eIcon.ToBitmap()
-        Dim fIcon As New Icon(My.Resources.remove, 3, 3)
-        bDelete.Image = fIcon.ToBitmap()
-        Dim gIcon As New Icon(My.Resources.Print, 3, 3)
-        bPrint.Image = gIcon.ToBitmap()
-        Dim hIcon As New Icon(My.Resources.Save, 3, 3)
-        bSave.Image = hIcon.ToBitmap()
+        bAdd.Image = New Icon(My.Resources.add, 3, 3).ToBitmap()
+        bFolder.Image = New Icon(My.Resources.Folder, 3, 3).ToBitmap()
+        bSettings.Image = New Icon(My.Resources.Settings, 3, 3).ToBitmap()
+        bHelp.Image = New Icon(My.Resources.Help, 3, 3).ToBitmap()
+        bEdit.Image = New Icon(My.Resources.Edit, 3, 3).ToBitmap()
+        bDelete.Image = New Icon(My.Resources.remove, 3, 3).ToBitmap()
+        bPrint.Image = New Icon(My.Resources.Print, 3, 3).ToBitmap()
+        bSave.Image = New Icon(My.Resources.Save, 3, 3).ToBitmap()
 
         Dim param As String
 
@@ -70,9 +62,7 @@ Partial Public Class fMain
         Next param
 
 
-        Dim iIcon As Icon
-        iIcon = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath)
-        pIcon.BackgroundImage = iIcon.ToBitmap()
+        pIcon.BackgroundImage = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath).ToBitmap()
 
         Cursor = Cursors.Default
 

@@ -43,17 +43,15 @@ Public Class fPrintPre
         ' This sets the file options to match the checkbox's starting state.
         Call chkFile_CheckedChanged(sender, e)
 
-        Dim ico As New Icon(My.Resources.Print, 3, 3)
-
-        bPrint.Image = ico.ToBitmap
+        bPrint.Image = New Icon(My.Resources.Print, 3, 3).ToBitmap
 
     End Sub
 
     'for form moving
     Private Sub fPrintPre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
-        X.Text = CStr(e.Location.X)
-        Y.Text = CStr(e.Location.Y)
+        X.Text = e.Location.X
+        Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
 
@@ -65,8 +63,8 @@ Public Class fPrintPre
             Me.Cursor = Cursors.Arrow
             ' The form moves by the distance between the press and release points. For example, a
             ' press at X=100 and a release at X=130 moves it 30 to the right.
-            Me.Left = CInt(Me.Left + (e.Location.X - CDbl(X.Text)))
-            Me.Top = CInt(Me.Top + (e.Location.Y - CDbl(Y.Text)))
+            Me.Left = Me.Left + (e.Location.X - X.Text)
+            Me.Top = Me.Top + (e.Location.Y - Y.Text)
             sys.Enabled = True
         End If
 
@@ -99,7 +97,6 @@ Public Class fPrintPre
         Printer.PrintFileName = tPFName.Text
 
         tPrint.Enabled = True
-        Exit Sub
 
     End Sub
 
@@ -155,8 +152,6 @@ Public Class fPrintPre
             lDes2.Visible = False
 
         End If
-
-        Exit Sub
 
     End Sub
 

@@ -41,8 +41,7 @@ Public Class fProp
     Private Sub fProp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         bLoad_Click(sender, e)
         ' Create a new icon from the resources.
-        Dim myIcon As New Icon(My.Resources.OK, 3, 3)
-        bOK.Image = myIcon.ToBitmap
+        bOK.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap
     End Sub
 
     ' This sub handles drag functions..

@@ -23,12 +23,9 @@ Public Class fSettings
         chkWhat.Checked = My.Settings.StartupNote
 
         'Load images
-        Dim ok As New Icon(My.Resources.OK, 3, 3)
-        bOK.Image = ok.ToBitmap
-        Dim help As New Icon(My.Resources.Help, 3, 3)
-        bHelp.Image = help.ToBitmap
-        Dim dir As New Icon(My.Resources.Folder, 3, 3)
-        bPChange.Image = dir.ToBitmap
+        bOK.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap
+        bHelp.Image = New Icon(My.Resources.Help, 3, 3).ToBitmap
+        bPChange.Image = New Icon(My.Resources.Folder, 3, 3).ToBitmap
     End Sub
 
     Private Sub fSettings_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
@@ -47,8 +44,8 @@ Public Class fSettings
             ' X and Y hold the press point in client coordinates, so the form moves by the drag
             ' distance. For example, a press at (40, 10) and a release at (90, 25) move it 50
             ' right and 15 down.
-            Me.Left = Me.Left + (e.Location.X - CDbl(X.Text))
-            Me.Top = Me.Top + (e.Location.Y - CDbl(Y.Text))
+            Me.Left = Me.Left + (e.Location.X - X.Text)
+            Me.Top = Me.Top + (e.Location.Y - Y.Text)
             sys.Enabled = True
         End If
     End Sub

@@ -18,12 +18,9 @@ Public Class fSetup
     Private Sub fSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         tpath.Text = My.Settings.Path
 
-        Dim A As New Icon(My.Resources.OK, 3, 3)
-        bOK.Image = A.ToBitmap
-        Dim H As New Icon(My.Resources.Help, 3, 3)
-        bHelp.Image = H.ToBitmap
-        Dim F As New Icon(My.Resources.Folder, 3, 3)
-        bFChange.Image = F.ToBitmap
+        bOK.Image = New Icon(My.Resources.OK, 3, 3).ToBitmap
+        bHelp.Image = New Icon(My.Resources.Help, 3, 3).ToBitmap
+        bFChange.Image = New Icon(My.Resources.Folder, 3, 3).ToBitmap
     End Sub
 #Region "Form moving"
     ''' <summary>
