@@ -24,29 +24,29 @@ Public Class fMain
         ' Loaded first so a run with no switch, or only /Search, still shows a page.
         web.Navigate(currPath + "\index.htm")
 
-        Dim result As String
+        Dim arg As String
         ' Each switch navigates in turn, so the last one wins. Switch names differ from pages:
         ' /Convert opens FAQ.htm.
-        For Each result In My.Application.CommandLineArgs
-            If result = "/Main" Then
+        For Each arg In My.Application.CommandLineArgs
+            If arg = "/Main" Then
                 web.Navigate(currPath & "\MainWindow.htm")
-            ElseIf result = "/Search" Then
+            ElseIf arg = "/Search" Then
                 tabC.SelectedIndex = 1
-            ElseIf result = "/About" Then
+            ElseIf arg = "/About" Then
                 web.Navigate(currPath & "\About.htm")
-            ElseIf result = "/Start" Then
+            ElseIf arg = "/Start" Then
                 web.Navigate(currPath & "\Start.htm")
-            ElseIf result = "/Convert" Then
+            ElseIf arg = "/Convert" Then
                 web.Navigate(currPath & "\FAQ.htm")
-            ElseIf result = "/Print" Then
+            ElseIf arg = "/Print" Then
                 web.Navigate(currPath & "\HowTo.htm")
-            ElseIf result = "/Prop" Then
+            ElseIf arg = "/Prop" Then
                 web.Navigate(currPath & "\Properties.htm")
-            ElseIf result = "/Settings" Then
+            ElseIf arg = "/Settings" Then
                 web.Navigate(currPath & "\Settings.htm")
-            ElseIf result = "/Viewer" Then
+            ElseIf arg = "/Viewer" Then
                 web.Navigate(currPath & "\ImageViewer.htm")
-            ElseIf result = "/WhatsNew" Then
+            ElseIf arg = "/WhatsNew" Then
                 web.Navigate(currPath & "\WhatsNew.htm")
             End If
         Next
@@ -127,15 +127,15 @@ Public Class fMain
     Private Sub bSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSearch.Click
         ListB.Items.Clear()
         ListB.Enabled = True
-        Dim result As String
+        Dim file As String
         ' Only .htm files directly in the program folder are read, matched case-insensitively
         ' against raw text, markup included.
-        For Each result In My.Computer.FileSystem.GetFiles(currPath, FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
-            If My.Computer.FileSystem.ReadAllText(result).ToLower.Contains(tFind.Text.ToLower) Then
-                Dim s3 As String = My.Computer.FileSystem.GetFileInfo(result).Name
+        For Each file In My.Computer.FileSystem.GetFiles(currPath, FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
+            If My.Computer.FileSystem.ReadAllText(file).ToLower.Contains(tFind.Text.ToLower) Then
+                Dim page As String = My.Computer.FileSystem.GetFileInfo(file).Name
                 ' "FAQ.htm" becomes "FAQ"; the selection handler adds ".htm" back.
-                s3 = s3.Remove(s3.Length - 4, 4)
-                ListB.Items.Add(s3)
+                page = page.Remove(page.Length - 4, 4)
+                ListB.Items.Add(page)
             End If
         Next
         ' Disabled so the placeholder can't be picked and opened as a page.

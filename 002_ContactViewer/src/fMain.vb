@@ -68,11 +68,11 @@ Public Class fMain
 
     Private Sub bEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bEdit.Click
         If My.Computer.FileSystem.FileExists(currpath & "\Phonebook.exe") Then
-            Dim tmp As String
+            Dim folder As String
             ' Passes only the folder name: \Alpha\pic.jpg gives Alpha.
-            tmp = My.Computer.FileSystem.GetParentPath(tFile.Text)
-            tmp = My.Computer.FileSystem.GetFileInfo(tmp).Name
-            Shell(currpath & "\Phonebook.exe """ & tmp & """", AppWinStyle.NormalFocus, False, -1)
+            folder = My.Computer.FileSystem.GetParentPath(tFile.Text)
+            folder = My.Computer.FileSystem.GetFileInfo(folder).Name
+            Shell(currpath & "\Phonebook.exe """ & folder & """", AppWinStyle.NormalFocus, False, -1)
         Else
             MsgBox("Alrotro Phonebook is not installed", MsgBoxStyle.Information, "Alrotro Contact Viewer")
         End If

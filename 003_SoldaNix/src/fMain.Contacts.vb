@@ -303,18 +303,18 @@ Partial Public Class fMain
         If tFind.Text.Length > 0 Then
             Dim search As Integer = tFind.Text.Length
             'to measure how many letters were entered into tFind textbox
-            For Each lists As String In ListB.Items
+            For Each item As String In ListB.Items
                 'To seek if there is any item in the list begins with the entered letters on the tFind texbox
                 Try
                     ' Remove keeps only the first search characters, so this is a case-insensitive
                     ' prefix match. With "an" typed, search is 2 and "Anna".Remove(2, 2) gives
                     ' "An", which matches. An item shorter than the typed text makes the count
                     ' negative, so Remove throws and the empty Catch skips that item.
-                    If lists.Remove(search, lists.Length - search).ToLower = tFind.Text.ToLower Then
+                    If item.Remove(search, item.Length - search).ToLower = tFind.Text.ToLower Then
                         'Once it detected a file begin with the name that has the letters as shown in the tFind textbox, the list item will be selected and shown in the listbox
 
                         'Crash protection
-                        ListB.SelectedItem = lists
+                        ListB.SelectedItem = item
                         ' Only the first matching item in list order is selected. Selecting it
                         ' raises SelectedIndexChanged, which loads that contact's details.
                         Exit For

@@ -81,12 +81,12 @@ Partial Public Class fMain
 
         ' True makes the content search ignore case. It runs even when the search box is empty.
         For Each st As String In My.Computer.FileSystem.FindInFiles(My.Settings.Path + "\Contacts", tFind.Text, True, FileIO.SearchOption.SearchAllSubDirectories)
-            Dim fil As String
+            Dim folder As String
             ' A hit is reported by the folder that holds the matched file, because contacts are
             ' folders, not files.
-            fil = My.Computer.FileSystem.GetParentPath(st)
-            If Not ListB.Items.Contains(My.Computer.FileSystem.GetFileInfo(fil).Name) Then
-                ListB.Items.Add(My.Computer.FileSystem.GetFileInfo(fil).Name)
+            folder = My.Computer.FileSystem.GetParentPath(st)
+            If Not ListB.Items.Contains(My.Computer.FileSystem.GetFileInfo(folder).Name) Then
+                ListB.Items.Add(My.Computer.FileSystem.GetFileInfo(folder).Name)
                 i = i + 1
             End If
         Next

@@ -107,30 +107,30 @@ Public Class fProp
     ''' Example: 123456789 bytes / 1048576 = 117.737..., shown as "117.7 MB".
     ''' </summary>
     Private Sub bSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSize.Click
-        ' constant for sizing
-        Dim cons As Double
-        cons = lSize.Text
+        ' the byte count, then that count in the unit shown
+        Dim amount As Double
+        amount = lSize.Text
         'set the size to a maximum of 5 values !
-        If cons < 2 ^ 10 Then
-            lSize.Text = cons.ToString
+        If amount < 2 ^ 10 Then
+            lSize.Text = amount.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) + " Bytes"
             Else
                 lSize.Text = lSize.Text + " Bytes"
             End If
-        ElseIf cons < 2 ^ 20 Then
+        ElseIf amount < 2 ^ 20 Then
             ' Convert to the KB
-            cons = cons / (2 ^ 10)
-            lSize.Text = cons.ToString
+            amount = amount / (2 ^ 10)
+            lSize.Text = amount.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) + " KB"
             Else
                 lSize.Text = lSize.Text + " KB"
             End If
-        ElseIf cons < 2 ^ 30 Then
+        ElseIf amount < 2 ^ 30 Then
             ' Convert to the MB
-            cons = cons / (2 ^ 20)
-            lSize.Text = cons.ToString
+            amount = amount / (2 ^ 20)
+            lSize.Text = amount.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) + " MB"
             Else
@@ -138,8 +138,8 @@ Public Class fProp
             End If
         Else
             ' Finally convert it to GB
-            cons = cons / (2 ^ 30)
-            lSize.Text = cons.ToString
+            amount = amount / (2 ^ 30)
+            lSize.Text = amount.ToString
             If lSize.Text.Length > 5 Then
                 ' When the whole-number part alone has five or more digits, everything from the
                 ' dot on is dropped, leaving whole gigabytes.

@@ -6,8 +6,8 @@ Namespace My
         Private Sub MyApplication_StartupNextInstance(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
             ' Each argument overwrites tFile, so only the last is used; with none, the previous
             ' path is reloaded.
-            For Each z As String In e.CommandLine
-                My.Forms.fMain.tFile.Text = z
+            For Each arg As String In e.CommandLine
+                My.Forms.fMain.tFile.Text = arg
             Next
             Try
                 Dim fname As String
