@@ -11,7 +11,7 @@ Partial Public Class fMain
     Dim accepted As Boolean = False, add As Boolean = True, saved As Boolean = True
     ''' <summary>
     ''' Evaluated once when the form is constructed, before the body of New runs. GetParentPath
-    ''' drops the last path segment, so an executable at C:\Book\fMain.exe gives C:\Book with no
+    ''' drops the last path segment, so an executable at C:\Book\Phonebook.exe gives C:\Book with no
     ''' trailing backslash; a separator must be added before joining a file name to it.
     ''' </summary>
     Friend currpath As String = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath)
